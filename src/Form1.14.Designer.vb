@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox535 As PictureBox
+    Friend WithEvents PictureBox536 As PictureBox
+    Friend WithEvents PictureBox537 As PictureBox
+    Friend WithEvents PictureBox538 As PictureBox
+    Friend WithEvents PictureBox539 As PictureBox
+    Friend WithEvents PictureBox540 As PictureBox
+    Friend WithEvents PictureBox541 As PictureBox
+    Friend WithEvents PictureBox542 As PictureBox
+    Friend WithEvents PictureBox543 As PictureBox
+    Friend WithEvents PictureBox544 As PictureBox
+    Friend WithEvents PictureBox545 As PictureBox
+    Friend WithEvents PictureBox546 As PictureBox
+    Friend WithEvents PictureBox547 As PictureBox
+    Friend WithEvents PictureBox548 As PictureBox
+    Friend WithEvents PictureBox549 As PictureBox
+    Friend WithEvents PictureBox550 As PictureBox
+    Friend WithEvents PictureBox551 As PictureBox
+    Friend WithEvents PictureBox552 As PictureBox
+    Friend WithEvents Button8 As Button
+    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents GennaioListbox1 As ListBox
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents FebbraioListBox1 As ListBox
+    Friend WithEvents MarzoListBox1 As ListBox
+    Friend WithEvents AprileListBox1 As ListBox
+    Friend WithEvents MaggioListBox1 As ListBox
+    Friend WithEvents GiugnoListBox1 As ListBox
+    Friend WithEvents LuglioListBox1 As ListBox
+    Friend WithEvents AgostoListBox1 As ListBox
+    Friend WithEvents SettembreListBox1 As ListBox
+    Friend WithEvents OttobreListBox1 As ListBox
+    Friend WithEvents NovembreListBox1 As ListBox
+    Friend WithEvents DicembreListBox1 As ListBox
+    Friend WithEvents ContextMenuStrip2 As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem4 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As ToolStripMenuItem
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents PictureBox553 As PictureBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Button9 As Button
+    Friend WithEvents OpenFileDialog2 As OpenFileDialog
+End Class

@@ -1,0 +1,125 @@
+Imports Word = Microsoft.Office.Interop.Word
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RichTextBox1 As RichTextBox
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents RichTextBox2 As RichTextBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents Label9 As Label
+    Friend WithEvents TextBox6 As TextBox
+    Friend WithEvents FlowLayoutPanel15 As FlowLayoutPanel
+    Friend WithEvents ToolStripMenuItem7 As ToolStripMenuItem
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents TextBox8 As TextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Button12 As Button
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents ListBox2 As ListBox
+    Friend WithEvents ListBox3 As ListBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents CheckBox1 As CheckBox
+
+    ''' <summary>
+    ''' Plain-text load: starts its own Word instance, reads the paragraphs, then closes the
+    ''' document and quits Word.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim result As DialogResult = OpenFileDialog1.ShowDialog()
+        Try
+
+            If result = DialogResult.OK Then
+
+                Dim sFilename As String = OpenFileDialog1.FileName
+                Dim wApp As Word._Application = New Word.Application()
+                Dim wDocs As Word.Documents = wApp.Documents
+                Dim q() As String
+                Dim wDoc As Word._Document = wDocs.Open(sFilename.ToString())
+                ' Range.Text of a paragraph ends with its paragraph mark; Trim drops it and
+                ' surrounding blanks, giving one editor line per paragraph, empty paragraphs as
+                ' empty lines.
+                q = wDoc.Paragraphs.Cast(Of Word.Paragraph).Select(Function(x) x.Range.Text.Trim()).ToArray()
+                RichTextBox1.Lines = q 'nur der Text
+                Dim save As Boolean = False
+                Dim m = Type.Missing
+                ' Closes without saving, so the file on disk stays unchanged.
+                wDoc.Close(save, m, m)
+                Dim u = Type.Missing
+                wApp.Quit(u, u, u)
+
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Formatted load: copies the whole document through the clipboard as RTF.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+
+        Dim op As New OpenFileDialog
+        op.ValidateNames = True
+        op.Multiselect = False
+        op.Filter = "Word|*.doc;*.docx"
+
+        With op
+            If (.ShowDialog() = DialogResult.OK) Then
+
+                Dim ReadOnly1 As Object = True
+                Dim ReadOnly2 As Object = True
+                Dim Visible_y As Object = True
+                Dim Filepath As Object = op.FileName()
+                Dim missing As Object = Type.Missing
+                Dim Visible_n As Object = False
+                Dim idx As Object = 0
+                Dim MyWord As New Word.Application()
+                MyWord.Visible = False
+
+                Dim MyDocs As Word.Documents = MyWord.Documents
+                Dim oData As IDataObject
+                ' Positional arguments of Documents.Open are FileName, ConfirmConversions,
+                ' ReadOnly; both flags are True here.
+                Dim MyDoc As Word.Document = MyDocs.Open(Filepath, ReadOnly1, ReadOnly2)
+                MyDoc.ActiveWindow.Selection.WholeStory()
+                ' Replaces whatever the user had on the clipboard.
+                MyDoc.ActiveWindow.Selection.Copy()
+
+                oData = Clipboard.GetDataObject()
+
+                ' Reads the RTF format, so this must follow Copy.
+                RichTextBox1.Rtf = oData.GetData(DataFormats.Rtf)
+
+
+                Dim application As Word._Application = MyWord
+
+                application.Quit(missing, missing, missing)
+                MyWord.Quit()
+
+                ' Comparing a string with Nothing in VB tests for empty, so only a non-empty
+                ' second editor is cleared.
+                If RichTextBox2.Text <> Nothing Then
+                    RichTextBox2.Text = ""
+                End If
+
+            End If
+        End With
+    End Sub
+End Class
