@@ -471,18 +471,18 @@ Partial Public Class Form1
                             End If
                             altetixfilemenupost.Close()
                             ' Array.Clear sets every entry back to Nothing before the next year.
-                            Array.Clear(altetixdescrizionegennaio)
-                            Array.Clear(altetixdescrizionefebbraio)
-                            Array.Clear(altetixdescrizionemarzo)
-                            Array.Clear(altetixdescrizioneaprile)
-                            Array.Clear(altetixdescrizionemaggio)
-                            Array.Clear(altetixdescrizionegiugno)
-                            Array.Clear(altetixdescrizioneluglio)
-                            Array.Clear(altetixdescrizioneagosto)
-                            Array.Clear(altetixdescrizionesettembre)
-                            Array.Clear(altetixdescrizioneottobre)
-                            Array.Clear(altetixdescrizionenovembre)
-                            Array.Clear(altetixdescrizionedicembre)
+                            Array.Clear(altetixdescrizionegennaio, 0, altetixdescrizionegennaio.Length)
+                            Array.Clear(altetixdescrizionefebbraio, 0, altetixdescrizionefebbraio.Length)
+                            Array.Clear(altetixdescrizionemarzo, 0, altetixdescrizionemarzo.Length)
+                            Array.Clear(altetixdescrizioneaprile, 0, altetixdescrizioneaprile.Length)
+                            Array.Clear(altetixdescrizionemaggio, 0, altetixdescrizionemaggio.Length)
+                            Array.Clear(altetixdescrizionegiugno, 0, altetixdescrizionegiugno.Length)
+                            Array.Clear(altetixdescrizioneluglio, 0, altetixdescrizioneluglio.Length)
+                            Array.Clear(altetixdescrizioneagosto, 0, altetixdescrizioneagosto.Length)
+                            Array.Clear(altetixdescrizionesettembre, 0, altetixdescrizionesettembre.Length)
+                            Array.Clear(altetixdescrizioneottobre, 0, altetixdescrizioneottobre.Length)
+                            Array.Clear(altetixdescrizionenovembre, 0, altetixdescrizionenovembre.Length)
+                            Array.Clear(altetixdescrizionedicembre, 0, altetixdescrizionedicembre.Length)
                         End While
 
                         Dim altetixcontatore As Integer = 0
@@ -572,7 +572,7 @@ Partial Public Class Form1
 
                         '-----------------------------------------------------------------------------
                         'copia del file di partenza (TextBox3) nella cartella inserita nella TextBox4
-                        Dim altetixmycopia() As String = Split(TextBox3.Text, "\")
+                        Dim altetixmycopia() As String = Split(TextBox3.Text, IO.Path.DirectorySeparatorChar)
                         If TextBox3.TextLength > 0 AndAlso TextBox4.TextLength > 0 Then
                             ' An existing file of the same name in the target folder is replaced
                             ' only when CheckBox1 is checked. Otherwise it is left as is, with no
@@ -624,6 +624,24 @@ Partial Public Class Form1
             MaskedTextBox1.Focus()
         End If
 
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
+            TextBox3.Text = OpenFileDialog2.FileName
+        End If
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox4.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox5.Text = FolderBrowserDialog1.SelectedPath
+        End If
     End Sub
 
 End Class

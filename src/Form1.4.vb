@@ -51,13 +51,13 @@ Partial Class Form1
 
         ' Splitting on the heading and joining the pieces again drops the heading text, leaving
         ' only URLs and whitespace.
-        fonti3 = fonti2.Split("Per il post di ICT - Information and Comunications Technology su Facebook:")
+        fonti3 = fonti2.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
 
         For a = 0 To fonti3.Count - 1
             provv1 = provv1 & fonti3(a)
         Next
 
-        fonti4 = provv1.Split("https://")
+        fonti4 = provv1.Split({"https://"}, StringSplitOptions.None)
         For a = 0 To fonti4.Count - 1
             If a > 0 Then
                 ' The piece holding the Facebook page address goes to fonti6, and the last such
@@ -208,7 +208,7 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "(", "&lpar;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, ")", "&rpar;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, ")", "&rpar;")
-        RichTextBox3.Text = Replace(RichTextBox3.Text, "=", "&rpar;")
+        RichTextBox3.Text = Replace(RichTextBox3.Text, "=", "&equals;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "‘", "&lsquo;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "’", "&rsquo;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, ",", "&comma;")
@@ -277,10 +277,10 @@ Partial Class Form1
         Dim fonti3 As String()
         Dim fonti4 As String()
 
-        fonti3 = fonti2.Split("Per il post di ICT - Information and Comunications Technology su Facebook:")
+        fonti3 = fonti2.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
         ' Needs the heading to be present, so that fonti3 has two pieces, and at least three URLs,
         ' so that fonti4 has four pieces. Otherwise IndexOutOfRangeException is raised.
-        fonti4 = (fonti3(0) & fonti3(1)).Split("https://")
+        fonti4 = (fonti3(0) & fonti3(1)).Split({"https://"}, StringSplitOptions.None)
 
         ' Only the third URL is checked for the Facebook address.
         If fonti4(3).IndexOf("facebook.com/example.page") <> -1 Then

@@ -1060,4 +1060,100 @@ Partial Public Class Form1
         Me.RichTextBox3.SelectedText = "&dash;"
     End Sub
 
+    Private Sub PictureBox523_Click(sender As Object, e As EventArgs) Handles PictureBox523.Click
+        Me.RichTextBox3.SelectedText = "&period;"
+    End Sub
+
+    Private Sub PictureBox524_Click(sender As Object, e As EventArgs) Handles PictureBox524.Click
+        Me.RichTextBox3.SelectedText = "&sol;"
+    End Sub
+
+    Private Sub PictureBox525_Click(sender As Object, e As EventArgs) Handles PictureBox525.Click
+        Me.RichTextBox3.SelectedText = "&bsol;"
+    End Sub
+
+    Private Sub PictureBox526_Click(sender As Object, e As EventArgs) Handles PictureBox526.Click
+        Me.RichTextBox3.SelectedText = "&vert;"
+    End Sub
+
+    Private Sub PictureBox527_Click(sender As Object, e As EventArgs) Handles PictureBox527.Click
+        Me.RichTextBox3.SelectedText = "&lowbar;"
+    End Sub
+
+    Private Sub PictureBox528_Click(sender As Object, e As EventArgs) Handles PictureBox528.Click
+        Me.RichTextBox3.SelectedText = "&ndash;"
+    End Sub
+
+    Private Sub PictureBox529_Click(sender As Object, e As EventArgs) Handles PictureBox529.Click
+        Me.RichTextBox3.SelectedText = "&mdash;"
+    End Sub
+
+    Private Sub PictureBox530_Click(sender As Object, e As EventArgs) Handles PictureBox530.Click
+        Me.RichTextBox3.SelectedText = "&horbar;"
+    End Sub
+
+    Private Sub PictureBox531_Click(sender As Object, e As EventArgs) Handles PictureBox531.Click
+        Me.RichTextBox3.SelectedText = "&hellip;"
+    End Sub
+
+    Private Sub PictureBox532_Click(sender As Object, e As EventArgs) Handles PictureBox532.Click
+        Me.RichTextBox3.SelectedText = "&bull;"
+    End Sub
+
+    Private Sub PictureBox533_Click(sender As Object, e As EventArgs) Handles PictureBox533.Click
+        Me.RichTextBox3.SelectedText = "&middot;"
+    End Sub
+
+    Private Sub PictureBox534_Click(sender As Object, e As EventArgs) Handles PictureBox534.Click
+        Me.RichTextBox3.SelectedText = "&Dagger;"
+    End Sub
+
+    Private Sub PictureBox535_Click(sender As Object, e As EventArgs) Handles PictureBox535.Click
+        Me.RichTextBox3.SelectedText = "&sbquo;"
+    End Sub
+
+    Private Sub PictureBox536_Click(sender As Object, e As EventArgs) Handles PictureBox536.Click
+        Me.RichTextBox3.SelectedText = "&bdquo;"
+    End Sub
+
+    Private Sub PictureBox537_Click(sender As Object, e As EventArgs) Handles PictureBox537.Click
+        Me.RichTextBox3.SelectedText = "&lang;"
+    End Sub
+
+    Private Sub PictureBox538_Click(sender As Object, e As EventArgs) Handles PictureBox538.Click
+        Me.RichTextBox3.SelectedText = "&rang;"
+    End Sub
+
+    Private Sub PictureBox539_Click(sender As Object, e As EventArgs) Handles PictureBox539.Click
+        Me.RichTextBox3.SelectedText = "&lceil;"
+    End Sub
+
+    Private Sub PictureBox540_Click(sender As Object, e As EventArgs) Handles PictureBox540.Click
+        Me.RichTextBox3.SelectedText = "&rceil;"
+    End Sub
+
+    Private Sub PictureBox541_Click(sender As Object, e As EventArgs) Handles PictureBox541.Click
+        Me.RichTextBox3.SelectedText = "&lfloor;"
+    End Sub
+
+    Private Sub PictureBox542_Click(sender As Object, e As EventArgs) Handles PictureBox542.Click
+        Me.RichTextBox3.SelectedText = "&rfloor;"
+    End Sub
+
+    Private Sub PictureBox543_Click(sender As Object, e As EventArgs) Handles PictureBox543.Click
+        Me.RichTextBox3.SelectedText = "&lopar;"
+    End Sub
+
+    Private Sub PictureBox544_Click(sender As Object, e As EventArgs) Handles PictureBox544.Click
+        Me.RichTextBox3.SelectedText = "&ropar;"
+    End Sub
+
+    Private Sub PictureBox545_Click(sender As Object, e As EventArgs) Handles PictureBox545.Click
+        Me.RichTextBox3.SelectedText = "&lbrke;"
+    End Sub
+
+    Private Sub PictureBox546_Click(sender As Object, e As EventArgs) Handles PictureBox546.Click
+        Me.RichTextBox3.SelectedText = "&rbrke;"
+    End Sub
+
 End Class
