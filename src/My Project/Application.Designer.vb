@@ -1,6 +1,5 @@
 Namespace My
 
-    'NOTA: questo file è generato automaticamente; non modificarlo direttamente.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
