@@ -20,8 +20,7 @@ Public Class CaricamentoTest
         Using f = NuovoForm()
             f.RichTextBox1.Text = "prima"
             ScegliFile(testo)
-            Dim messaggi = AlMessaggio()
-            f.Button1.PerformClick()
+            Dim messaggi = AlMessaggioDopo(AddressOf f.Button1.PerformClick)
             Assert.Single(messaggi)
             Assert.NotEmpty(messaggi(0))
             Assert.Equal("prima", f.RichTextBox1.Text)

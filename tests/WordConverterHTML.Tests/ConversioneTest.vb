@@ -67,7 +67,7 @@ Public Class ConversioneTest
             For n = 1 To 552
                 If n = 45 Then Continue For
                 f.RichTextBox3.Text = ""
-                Clic(CType(f.Controls.Find("PictureBox" & n, True).Single(), Control))
+                Clic(f.Controls.Find("PictureBox" & n, True).Single())
                 inseriti.Add(f.RichTextBox3.Text)
             Next
             Assert.All(inseriti, Sub(testo) Assert.Matches("^&(#[0-9]+|[A-Za-z0-9]+);$", testo))

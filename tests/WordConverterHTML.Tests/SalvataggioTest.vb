@@ -70,10 +70,4 @@ Public Class SalvataggioTest
         End Using
     End Sub
 
-    Private Shared Function AlMessaggioDopo(azione As Action) As List(Of String)
-        Dim messaggi = AlMessaggio()
-        azione()
-        Return messaggi
-    End Function
-
 End Class

@@ -48,14 +48,15 @@ Module Schermo
         AllaFinestra(Sub(dialogo) CType(dialogo.AcceptButton, Button).PerformClick())
     End Sub
 
-    ' Chiude il prossimo messaggio; la lista restituita ne riceve il testo.
-    Function AlMessaggio() As List(Of String)
+    ' Esegue azione chiudendo il messaggio che apre; restituisce i testi dei messaggi chiusi.
+    Function AlMessaggioDopo(azione As Action) As List(Of String)
         Dim testi As New List(Of String)
         AllaFinestra(
             Sub(messaggio)
                 testi.Add(CStr(messaggio.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(messaggio)))
                 messaggio.Close()
             End Sub)
+        azione()
         Return testi
     End Function
 
