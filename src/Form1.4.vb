@@ -61,9 +61,9 @@ Partial Class Form1
         For a = 0 To fonti4.Count - 1
             If a > 0 Then
                 ' The piece holding the Facebook page address goes to fonti6, and the last such
-                ' piece wins. Every other piece is kept with its prefix restored.
+                ' piece wins; every other piece goes to fonti5. Both get back the https:// prefix.
                 If fonti4(a).IndexOf("facebook.com/example.page") <> -1 Then
-                    fonti6 = fonti4(a)
+                    fonti6 = "https://" & fonti4(a)
                 Else
                     fonti5(c) = "https://" & fonti4(a)
                     c = c + 1
@@ -170,6 +170,8 @@ Partial Class Form1
             End If
         Next
 
+        RichTextBox3.Text = Replace(RichTextBox3.Text, "&", "&amp;")
+        RichTextBox3.Text = Replace(RichTextBox3.Text, ";", "&semi;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "À", "&Agrave;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "à", "&agrave;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "á", "&aacute;")
@@ -203,7 +205,6 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "€", "&euro;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "%", "&percnt;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "‰", "&permil;")
-        RichTextBox3.Text = Replace(RichTextBox3.Text, "&", "&amp;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "(", "&lpar;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "(", "&lpar;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, ")", "&rpar;")
@@ -229,7 +230,6 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "]", "&rbrack;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "{", "&lbrace;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "}", "&rbrace;")
-        RichTextBox3.Text = Replace(RichTextBox3.Text, ";", "&semi;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, ":", "&colon;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "-", "&dash;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "_", "&lowbar;")
@@ -238,6 +238,7 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "<br &sol;>", "<br />")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "<&sol;em>", "</em>")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "<&sol;b>", "</b>")
+        RichTextBox3.Text = Replace(RichTextBox3.Text, "&amp&semi;", "&amp;")
 
     End Function
     ''' <summary>

@@ -15,12 +15,12 @@ Public Class ConversioneTest
                                      "\b Fonti:\b0\par https://a.example/uno\par https://b.example/due\par " &
                                      Facebook & "\par https://www.facebook.com/example.page\par ")
             f.Button4.PerformClick()
-            Assert.Equal("Citt&amp&semi;agrave&semi; <em>bella</em> e <b>forte</b> e <em><b>tutto</b></em>&amp&semi;excl&semi;" & vbCr &
+            Assert.Equal("Citt&agrave; <em>bella</em> e <b>forte</b> e <em><b>tutto</b></em>&excl;" & vbCr &
                          "<b>Fonti&colon;</b><br />" & vbCr &
                          "<a href=""https://a.example/uno"">1</a><br />" & vbCr &
                          "<a href=""https://b.example/due"">2</a><br />" & vbCr &
                          "<br /><b>Per il post di ICT &dash; Information and Comunications Technology su Facebook&colon;</b><br />" & vbCr &
-                         "<a href=""www.facebook.com/example.page"">Facebook</a>", f.RichTextBox3.Text)
+                         "<a href=""https://www.facebook.com/example.page"">Facebook</a>", f.RichTextBox3.Text)
         End Using
     End Sub
 
@@ -29,13 +29,13 @@ Public Class ConversioneTest
     Sub Button4StatiDeiTagEdEscape()
         Using f = NuovoForm()
             f.RichTextBox1.Rtf = Rtf("\i aa\b bb\i0 cc\i dd\b0 ee\i0\b ff\i gg\b0 hh\b jj\i0 kk ll\b0\i mm\i0\ul ss\ul0 ..\par " &
-                                     "x=1, (y) ""z"" 5% a_b: c-d\par \b Fonti:\b0\par https://a.example/\par " &
+                                     "x=1, (y) ""z"" 5% a_b: c-d & e;\par \b Fonti:\b0\par https://a.example/\par " &
                                      Facebook & " https://facebook.com/example.page\par ")
             f.Button4.PerformClick()
             ' Un carattere sottolineato non ha ramo e non viene copiato.
             Const Stili = "<em>aa</em>b<em><b>b</b></em>c<b>c</b>d<em><b>d</b></em>e<em>e</em>f<b>f</b>g<em><b>g</b></em>h<em>h</em>j<em><b>j</b></em>k<b>k ll</b>m<em>m</em>.."
-            Assert.StartsWith(Stili & vbLf & "<br />x&equals&semi;1&comma&semi; &lpar&semi;y&rpar&semi; " &
-                              "&amp&semi;quot&semi;z&amp&semi;quot&semi; 5&amp&semi;percnt&semi; a&lowbar;b&colon; c&dash;d" & vbCr & "<b>Fonti&colon;</b>",
+            Assert.StartsWith(Stili & vbLf & "<br />x&equals;1&comma; &lpar;y&rpar; " &
+                              "&quot;z&quot; 5&percnt; a&lowbar;b&colon; c&dash;d &amp; e&semi;" & vbCr & "<b>Fonti&colon;</b>",
                               f.RichTextBox3.Text.Replace(vbCrLf, vbLf))
         End Using
     End Sub
