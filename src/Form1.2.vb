@@ -48,20 +48,25 @@ Partial Public Class Form1
 
                 Dim sFilename As String = OpenFileDialog1.FileName
                 Dim wApp As Word._Application = New Word.Application()
-                Dim wDocs As Word.Documents = wApp.Documents
-                Dim q() As String
-                Dim wDoc As Word._Document = wDocs.Open(sFilename.ToString())
-                ' Range.Text of a paragraph ends with its paragraph mark; Trim drops it and
-                ' surrounding blanks, giving one editor line per paragraph, empty paragraphs as
-                ' empty lines.
-                q = wDoc.Paragraphs.Cast(Of Word.Paragraph).Select(Function(x) x.Range.Text.Trim()).ToArray()
-                RichTextBox1.Lines = q 'nur der Text
-                Dim save As Boolean = False
-                Dim m = Type.Missing
-                ' Closes without saving, so the file on disk stays unchanged.
-                wDoc.Close(save, m, m)
-                Dim u = Type.Missing
-                wApp.Quit(u, u, u)
+                ' Word is quit even when the document cannot be opened or read; the error then
+                ' reaches the message below.
+                Try
+                    Dim wDocs As Word.Documents = wApp.Documents
+                    Dim q() As String
+                    Dim wDoc As Word._Document = wDocs.Open(sFilename.ToString())
+                    ' Range.Text of a paragraph ends with its paragraph mark; Trim drops it and
+                    ' surrounding blanks, giving one editor line per paragraph, empty paragraphs as
+                    ' empty lines.
+                    q = wDoc.Paragraphs.Cast(Of Word.Paragraph).Select(Function(x) x.Range.Text.Trim()).ToArray()
+                    RichTextBox1.Lines = q 'nur der Text
+                    Dim save As Boolean = False
+                    Dim m = Type.Missing
+                    ' Closes without saving, so the file on disk stays unchanged.
+                    wDoc.Close(save, m, m)
+                Finally
+                    Dim u = Type.Missing
+                    wApp.Quit(u, u, u)
+                End Try
 
             End If
         Catch ex As Exception
@@ -93,31 +98,34 @@ Partial Public Class Form1
                 Dim MyWord As New Word.Application()
                 MyWord.Visible = False
 
-                Dim MyDocs As Word.Documents = MyWord.Documents
-                Dim oData As IDataObject
-                ' Positional arguments of Documents.Open are FileName, ConfirmConversions,
-                ' ReadOnly; both flags are True here.
-                Dim MyDoc As Word.Document = MyDocs.Open(Filepath, ReadOnly1, ReadOnly2)
-                MyDoc.ActiveWindow.Selection.WholeStory()
-                ' Replaces whatever the user had on the clipboard.
-                MyDoc.ActiveWindow.Selection.Copy()
+                ' As in Button1, an error shows in a message box and Word is quit once, in any case.
+                Try
+                    Dim MyDocs As Word.Documents = MyWord.Documents
+                    Dim oData As IDataObject
+                    ' Positional arguments of Documents.Open are FileName, ConfirmConversions,
+                    ' ReadOnly; both flags are True here.
+                    Dim MyDoc As Word.Document = MyDocs.Open(Filepath, ReadOnly1, ReadOnly2)
+                    MyDoc.ActiveWindow.Selection.WholeStory()
+                    ' Replaces whatever the user had on the clipboard.
+                    MyDoc.ActiveWindow.Selection.Copy()
 
-                oData = Clipboard.GetDataObject()
+                    oData = Clipboard.GetDataObject()
 
-                ' Reads the RTF format, so this must follow Copy.
-                RichTextBox1.Rtf = oData.GetData(DataFormats.Rtf)
+                    ' Reads the RTF format, so this must follow Copy.
+                    RichTextBox1.Rtf = oData.GetData(DataFormats.Rtf)
 
+                    ' Comparing a string with Nothing in VB tests for empty, so only a non-empty
+                    ' second editor is cleared.
+                    If RichTextBox2.Text <> Nothing Then
+                        RichTextBox2.Text = ""
+                    End If
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                Finally
+                    Dim application As Word._Application = MyWord
 
-                Dim application As Word._Application = MyWord
-
-                application.Quit(missing, missing, missing)
-                MyWord.Quit()
-
-                ' Comparing a string with Nothing in VB tests for empty, so only a non-empty
-                ' second editor is cleared.
-                If RichTextBox2.Text <> Nothing Then
-                    RichTextBox2.Text = ""
-                End If
+                    application.Quit(missing, missing, missing)
+                End Try
 
             End If
         End With

@@ -57,9 +57,9 @@ Partial Public Class Form1
         Else
             altetixmessaggio = False
         End If
-        ' The year is compared as a string. For four-digit years this orders like numbers, e.g.
-        ' "2024" lies between "1994" and "2150".
-        If altetixrecord(2) >= "1994" And altetixrecord(2) <= "2150" Then
+        ' The year is compared as a number, so a year typed only in part, e.g. "20", is out of
+        ' range.
+        If Val(altetixrecord(2)) >= 1994 And Val(altetixrecord(2)) <= 2150 Then
             If altetixmessaggio Then
                 altetixmessaggio = True
             End If
@@ -197,6 +197,7 @@ Partial Public Class Form1
                                     If altetixrecord2(1) = "Gennaio" Then
                                         ' Only the day is stored. The month is implied by which
                                         ' list box receives the value.
+                                        If altetixconta_gennaio > UBound(altetixdescrizionegennaio) Then ReDim Preserve altetixdescrizionegennaio(altetixconta_gennaio)
                                         altetixdescrizionegennaio(altetixconta_gennaio) = altetixrecord2(0)
 
                                         'riempire la listBox
@@ -206,6 +207,7 @@ Partial Public Class Form1
                                         altetixconta_gennaio += 1
                                     Else
                                         If altetixrecord2(1) = "Febbraio" Then
+                                            If altetixconta_febbraio > UBound(altetixdescrizionefebbraio) Then ReDim Preserve altetixdescrizionefebbraio(altetixconta_febbraio)
                                             altetixdescrizionefebbraio(altetixconta_febbraio) = altetixrecord2(0)
 
                                             'riempire la listBox
@@ -215,6 +217,7 @@ Partial Public Class Form1
                                             altetixconta_febbraio += 1
                                         Else
                                             If altetixrecord2(1) = "Marzo" Then
+                                                If altetixconta_marzo > UBound(altetixdescrizionemarzo) Then ReDim Preserve altetixdescrizionemarzo(altetixconta_marzo)
                                                 altetixdescrizionemarzo(altetixconta_marzo) = altetixrecord2(0)
 
                                                 'riempire la listBox
@@ -224,6 +227,7 @@ Partial Public Class Form1
                                                 altetixconta_marzo += 1
                                             Else
                                                 If altetixrecord2(1) = "Aprile" Then
+                                                    If altetixconta_aprile > UBound(altetixdescrizioneaprile) Then ReDim Preserve altetixdescrizioneaprile(altetixconta_aprile)
                                                     altetixdescrizioneaprile(altetixconta_aprile) = altetixrecord2(0)
 
                                                     'riempire la listBox
@@ -233,6 +237,7 @@ Partial Public Class Form1
                                                     altetixconta_aprile += 1
                                                 Else
                                                     If altetixrecord2(1) = "Maggio" Then
+                                                        If altetixconta_maggio > UBound(altetixdescrizionemaggio) Then ReDim Preserve altetixdescrizionemaggio(altetixconta_maggio)
                                                         altetixdescrizionemaggio(altetixconta_maggio) = altetixrecord2(0)
                                                         'riempire la listBox
                                                         MaggioListBox1.Items.Add(altetixdescrizionemaggio(altetixconta_maggio))
@@ -240,6 +245,7 @@ Partial Public Class Form1
                                                         altetixconta_maggio += 1
                                                     Else
                                                         If altetixrecord2(1) = "Giugno" Then
+                                                            If altetixconta_giugno > UBound(altetixdescrizionegiugno) Then ReDim Preserve altetixdescrizionegiugno(altetixconta_giugno)
                                                             altetixdescrizionegiugno(altetixconta_giugno) = altetixrecord2(0)
                                                             'riempire la listBox
                                                             GiugnoListBox1.Items.Add(altetixdescrizionegiugno(altetixconta_giugno))
@@ -247,6 +253,7 @@ Partial Public Class Form1
                                                             altetixconta_giugno += 1
                                                         Else
                                                             If altetixrecord2(1) = "Luglio" Then
+                                                                If altetixconta_luglio > UBound(altetixdescrizioneluglio) Then ReDim Preserve altetixdescrizioneluglio(altetixconta_luglio)
                                                                 altetixdescrizioneluglio(altetixconta_luglio) = altetixrecord2(0)
                                                                 'riempire la listBox
                                                                 LuglioListBox1.Items.Add(altetixdescrizioneluglio(altetixconta_luglio))
@@ -254,6 +261,7 @@ Partial Public Class Form1
                                                                 altetixconta_luglio += 1
                                                             Else
                                                                 If altetixrecord2(1) = "Agosto" Then
+                                                                    If altetixconta_agosto > UBound(altetixdescrizioneagosto) Then ReDim Preserve altetixdescrizioneagosto(altetixconta_agosto)
                                                                     altetixdescrizioneagosto(altetixconta_agosto) = altetixrecord2(0)
                                                                     'riempire la listBox
                                                                     AgostoListBox1.Items.Add(altetixdescrizioneagosto(altetixconta_agosto))
@@ -261,6 +269,7 @@ Partial Public Class Form1
                                                                     altetixconta_agosto += 1
                                                                 Else
                                                                     If altetixrecord2(1) = "Settembre" Then
+                                                                        If altetixconta_settembre > UBound(altetixdescrizionesettembre) Then ReDim Preserve altetixdescrizionesettembre(altetixconta_settembre)
                                                                         altetixdescrizionesettembre(altetixconta_settembre) = altetixrecord2(0)
                                                                         'riempire la listBox
                                                                         SettembreListBox1.Items.Add(altetixdescrizionesettembre(altetixconta_settembre))
@@ -268,6 +277,7 @@ Partial Public Class Form1
                                                                         altetixconta_settembre += 1
                                                                     Else
                                                                         If altetixrecord2(1) = "Ottobre" Then
+                                                                            If altetixconta_ottobre > UBound(altetixdescrizioneottobre) Then ReDim Preserve altetixdescrizioneottobre(altetixconta_ottobre)
                                                                             altetixdescrizioneottobre(altetixconta_ottobre) = altetixrecord2(0)
                                                                             'riempire la listBox
                                                                             OttobreListBox1.Items.Add(altetixdescrizioneottobre(altetixconta_ottobre))
@@ -275,6 +285,7 @@ Partial Public Class Form1
                                                                             altetixconta_ottobre += 1
                                                                         Else
                                                                             If altetixrecord2(1) = "Novembre" Then
+                                                                                If altetixconta_novembre > UBound(altetixdescrizionenovembre) Then ReDim Preserve altetixdescrizionenovembre(altetixconta_novembre)
                                                                                 altetixdescrizionenovembre(altetixconta_novembre) = altetixrecord2(0)
                                                                                 'riempire la listBox
                                                                                 NovembreListBox1.Items.Add(altetixdescrizionenovembre(altetixconta_novembre))
@@ -282,6 +293,7 @@ Partial Public Class Form1
                                                                                 altetixconta_novembre += 1
                                                                             Else
                                                                                 If altetixrecord2(1) = "Dicembre" Then
+                                                                                    If altetixconta_dicembre > UBound(altetixdescrizionedicembre) Then ReDim Preserve altetixdescrizionedicembre(altetixconta_dicembre)
                                                                                     altetixdescrizionedicembre(altetixconta_dicembre) = altetixrecord2(0)
                                                                                     'riempire la listBox
                                                                                     DicembreListBox1.Items.Add(altetixdescrizionedicembre(altetixconta_dicembre))
@@ -601,6 +613,7 @@ Partial Public Class Form1
                     Else
                         MsgBox("Non esiste alcuna cronologia", MsgBoxStyle.Exclamation, "Word Converter Html")
                     End If
+                    altetixtextannus.Close()
                 Else
                     ' By this point the description file and the history line are already written.
                     ' A retry with the same post id is refused by the existence check on the desc

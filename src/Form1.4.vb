@@ -10,7 +10,8 @@ Partial Class Form1
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         RichTextBox2.Text = ""
-        Dim fonti2 As String
+        ' Stays empty when the text has no "Fonti:" followed by a URL.
+        Dim fonti2 As String = ""
         For a = 0 To RichTextBox1.TextLength - 1
             RichTextBox1.Focus()
             RichTextBox1.Select(a, 6)
@@ -39,14 +40,15 @@ Partial Class Form1
 
         Dim fonti3 As String()
         Dim fonti4 As String()
-        ' Holds 16 entries, indices 0 to 15. A 17th non-Facebook URL raises
-        ' IndexOutOfRangeException.
+        ' Holds 16 entries, indices 0 to 15, and grows for each further non-Facebook URL.
         Dim fonti5(15) As String
-        Dim fonti6 As String = Nothing
+        ' Stays empty, giving an empty Facebook link, when no Facebook address is found.
+        Dim fonti6 As String = ""
         Dim provv1 As String
         Dim c = 0
         ' Tag state. "chiuso" means no tag open, "aperto" means em is open, "aperto1" means em and
-        ' b are open, and "aperto2" means b is open.
+        ' b are open, and "aperto2" means b is open. A change of style closes the open tags that
+        ' the new style lacks and opens those it adds.
         Dim t = "chiuso"
 
         ' Splitting on the heading and joining the pieces again drops the heading text, leaving
@@ -65,6 +67,7 @@ Partial Class Form1
                 If fonti4(a).IndexOf("facebook.com/example.page") <> -1 Then
                     fonti6 = "https://" & fonti4(a)
                 Else
+                    If c > UBound(fonti5) Then ReDim Preserve fonti5(c)
                     fonti5(c) = "https://" & fonti4(a)
                     c = c + 1
                 End If
@@ -88,11 +91,11 @@ Partial Class Form1
                 RichTextBox2.Text = RichTextBox2.Text & "</em>" & RichTextBox1.SelectedText.ToString
                 t = "chiuso"
             ElseIf t = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText.ToString
+                t = "aperto1"
             ElseIf t = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "</em><b>" & RichTextBox1.SelectedText.ToString
+                t = "aperto2"
             ElseIf (t = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
                 RichTextBox2.Text = RichTextBox2.Text & "<em><b>" & RichTextBox1.SelectedText.ToString
                 t = "aperto1"
@@ -102,11 +105,11 @@ Partial Class Form1
                 RichTextBox2.Text = RichTextBox2.Text & "</b></em>" & RichTextBox1.SelectedText.ToString
                 t = "chiuso"
             ElseIf t = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b></em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
+                t = "aperto"
             ElseIf t = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b></em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "</b></em><b>" & RichTextBox1.SelectedText.ToString
+                t = "aperto2"
             ElseIf t = "chiuso" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
                 RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText.ToString
                 t = "aperto2"
@@ -116,13 +119,17 @@ Partial Class Form1
                 RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
                 t = "chiuso"
             ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "</b><em><b>" & RichTextBox1.SelectedText.ToString
+                t = "aperto1"
             ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
+                RichTextBox2.Text = RichTextBox2.Text & "</b><em>" & RichTextBox1.SelectedText.ToString
+                t = "aperto"
             End If
         Next a
+        ' Closes the tags still open after the last character.
+        If t = "aperto" Then RichTextBox2.Text = RichTextBox2.Text & "</em>"
+        If t = "aperto1" Then RichTextBox2.Text = RichTextBox2.Text & "</b></em>"
+        If t = "aperto2" Then RichTextBox2.Text = RichTextBox2.Text & "</b>"
 
         ' Must run after the style loop fills RichTextBox2 and before the source list is appended,
         ' so the link markup is not escaped.
@@ -143,7 +150,6 @@ Partial Class Form1
             RichTextBox3.Text = RichTextBox3.Text & vbCr & "<a href=""" & fonti5(a) & """>" & (a + 1).ToString & "</a><br />"
         Next a
 
-        ' If no Facebook address was found, fonti6 is Nothing and IndexOf throws.
         Do While (fonti6.IndexOf(Chr(10)) <> -1)
             fonti6 = Mid(fonti6, 1, (fonti6.Length) - 1)
         Loop
@@ -158,6 +164,8 @@ Partial Class Form1
     ''' entities.
     ''' </summary>
     Function modificatesto()
+        ' Empties the output first, as the first line may be empty and not overwrite it.
+        RichTextBox3.Text = ""
         For n = 0 To RichTextBox2.Lines.Count - 1
             If RichTextBox2.Lines(n).ToString <> Nothing Then
                 If n = 0 Then
@@ -217,7 +225,7 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "'", "&apos;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "^", "&circ;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "ç", "&ccedil;")
-        RichTextBox3.Text = Replace(RichTextBox3.Text, "ç", "&Ccedil;")
+        RichTextBox3.Text = Replace(RichTextBox3.Text, "Ç", "&Ccedil;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "ç", "&Ccedil;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "∰", "&Cconint;")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "@", "&commat;")
@@ -252,9 +260,6 @@ Partial Class Form1
             RichTextBox1.Select(a, 6)
             If RichTextBox1.SelectedText = "Fonti:" Then
                 TextBox1.Text = "fontarelli"
-                ' Deletes the "Fonti:" marker from RichTextBox1 itself, so a later Button4 click
-                ' on the same text no longer finds the source block.
-                RichTextBox1.SelectedText = ""
                 For aa = a + 1 To RichTextBox1.TextLength - 1
                     RichTextBox1.Select(aa, 8)
                     If RichTextBox1.SelectedText = "https://" Then
@@ -297,8 +302,9 @@ Partial Class Form1
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Dim a As Integer
-        ' AscW throws ArgumentException when nothing is selected. For a character stored as a
-        ' surrogate pair, only the first unit's value is shown.
+        ' With nothing selected there is no character, and nothing is shown. For a character
+        ' stored as a surrogate pair, only the first unit's value is shown.
+        If RichTextBox1.SelectionLength = 0 Then Exit Sub
         a = AscW(RichTextBox1.SelectedText)
         TextBox1.Text = a.ToString()
     End Sub

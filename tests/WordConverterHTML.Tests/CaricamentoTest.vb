@@ -14,7 +14,7 @@ Public Class CaricamentoTest
     End Sub
 
     <Fact>
-    Sub Button1MostraLErroreDiUnFileCheNonEWord()
+    Sub Button1EButton2MostranoLErroreDiUnFileCheNonEWord()
         Dim testo = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".docx")
         File.WriteAllText(testo, "non sono un documento Word")
         Using f = NuovoForm()
@@ -23,6 +23,9 @@ Public Class CaricamentoTest
             Dim messaggi = AlMessaggioDopo(AddressOf f.Button1.PerformClick)
             Assert.Single(messaggi)
             Assert.NotEmpty(messaggi(0))
+            Assert.Equal("prima", f.RichTextBox1.Text)
+            ScegliFile(testo)
+            Assert.Single(AlMessaggioDopo(AddressOf f.Button2.PerformClick))
             Assert.Equal("prima", f.RichTextBox1.Text)
         End Using
     End Sub

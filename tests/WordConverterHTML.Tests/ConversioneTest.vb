@@ -33,10 +33,24 @@ Public Class ConversioneTest
                                      Facebook & " https://facebook.com/example.page\par ")
             f.Button4.PerformClick()
             ' Un carattere sottolineato non ha ramo e non viene copiato.
-            Const Stili = "<em>aa</em>b<em><b>b</b></em>c<b>c</b>d<em><b>d</b></em>e<em>e</em>f<b>f</b>g<em><b>g</b></em>h<em>h</em>j<em><b>j</b></em>k<b>k ll</b>m<em>m</em>.."
+            Const Stili = "<em>aa<b>bb</b></em><b>cc</b><em><b>dd</b>ee</em><b>ff</b><em><b>gg</b>hh<b>jj</b></em><b>kk ll</b><em>mm</em>.."
             Assert.StartsWith(Stili & vbLf & "<br />x&equals;1&comma; &lpar;y&rpar; " &
                               "&quot;z&quot; 5&percnt; a&lowbar;b&colon; c&dash;d &amp; e&semi;" & vbCr & "<b>Fonti&colon;</b>",
                               f.RichTextBox3.Text.Replace(vbCrLf, vbLf))
+        End Using
+    End Sub
+
+    ' Un testo senza fonti né Facebook, poi uno con 17 fonti.
+    <Fact>
+    Sub Button4SenzaFontiEConMolteFonti()
+        Using f = NuovoForm()
+            f.RichTextBox1.Text = "solo testo"
+            f.Button4.PerformClick()
+            Assert.StartsWith("solo testo" & vbCr & "<b>Fonti&colon;</b><br />" & vbCr & "<br />", f.RichTextBox3.Text)
+            f.RichTextBox1.Text = "Fonti:" & String.Concat(Enumerable.Range(1, 17).Select(Function(n) vbLf & "https://a.example/" & n)) &
+                                  vbLf & Facebook & vbLf & "https://facebook.com/example.page"
+            f.Button4.PerformClick()
+            Assert.Contains("<a href=""https://a.example/17"">17</a>", f.RichTextBox3.Text)
         End Using
     End Sub
 

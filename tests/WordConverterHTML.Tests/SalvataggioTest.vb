@@ -44,6 +44,19 @@ Public Class SalvataggioTest
     End Sub
 
     <Fact>
+    Sub Button3OrdinaUnMeseConPiuDi51Post()
+        NuovaCartellaCorrente()
+        File.WriteAllLines("annus.txt", {"2026"})
+        File.WriteAllLines("cronologiapost.txt", Enumerable.Range(1, 52).Select(Function(n) "01/Marzo/2026/desc" & n))
+        Using f = NuovoForm()
+            f.MaskedTextBox1.Text = "05/03/2026"
+            f.TextBox2.Text = "100"
+            Assert.Equal({"Procedura Completata"}, AlMessaggioDopo(AddressOf f.Button3.PerformClick))
+        End Using
+        Assert.Equal(53, File.ReadAllLines("menu_post_definitivo.txt").Length)
+    End Sub
+
+    <Fact>
     Sub Button3RifiutaDataIdentificativoEAnnualitaMancanti()
         NuovaCartellaCorrente()
         Using f = NuovoForm()
@@ -51,6 +64,8 @@ Public Class SalvataggioTest
             f.TextBox2.Text = "17"
             Assert.Equal({"Data non corretta o mancante"}, AlMessaggioDopo(AddressOf f.Button3.PerformClick))
             Assert.Equal(Color.Red, f.MaskedTextBox1.BackColor)
+            f.MaskedTextBox1.Text = "05/03/20"
+            Assert.Equal({"Data non corretta o mancante"}, AlMessaggioDopo(AddressOf f.Button3.PerformClick))
 
             f.MaskedTextBox1.Text = "05/03/2026"
             f.TextBox2.Text = ""
