@@ -254,7 +254,7 @@ Partial Class Form1
     ''' TextBox1.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim fonti2 As String
+        Dim fonti2 As String = ""
         For a = 0 To RichTextBox1.TextLength - 1
             RichTextBox1.Focus()
             RichTextBox1.Select(a, 6)
@@ -285,8 +285,10 @@ Partial Class Form1
 
         fonti3 = fonti2.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
         ' Needs the heading to be present, so that fonti3 has two pieces, and at least three URLs,
-        ' so that fonti4 has four pieces. Otherwise IndexOutOfRangeException is raised.
+        ' so that fonti4 has four pieces. Otherwise there are no three sources to show.
+        If fonti3.Length < 2 Then Exit Sub
         fonti4 = (fonti3(0) & fonti3(1)).Split({"https://"}, StringSplitOptions.None)
+        If fonti4.Length < 4 Then Exit Sub
 
         ' Only the third URL is checked for the Facebook address.
         If fonti4(3).IndexOf("facebook.com/example.page") <> -1 Then

@@ -57,6 +57,11 @@ Public Class ConversioneTest
     <Fact>
     Sub Button6MostraLeFontiEButton7IlCodiceDelCarattere()
         Using f = NuovoForm()
+            ' Senza fonti, o con meno di tre, non c'è nulla da mostrare.
+            For Each testo In {"solo testo", "Fonti:" & vbLf & "https://a.example/1" & vbLf & Facebook & vbLf & "https://facebook.com/example.page"}
+                f.RichTextBox1.Text = testo
+                f.Button6.PerformClick()
+            Next
             f.RichTextBox1.Text = "Perché" & vbLf & "Fonti:" & vbLf & "https://a.example/1" & vbLf & "https://b.example/2" & vbLf &
                                   "https://c.example/3" & vbLf & Facebook & vbLf & "https://www.facebook.com/example.page"
             f.Button6.PerformClick()
