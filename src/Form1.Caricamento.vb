@@ -52,20 +52,17 @@ Partial Public Class Form1
                 ' reaches the message below.
                 Try
                     Dim wDocs As Word.Documents = wApp.Documents
-                    Dim q() As String
-                    Dim wDoc As Word._Document = wDocs.Open(sFilename.ToString())
+                    Dim lines() As String
+                    Dim wDoc As Word._Document = wDocs.Open(sFilename)
                     ' Range.Text of a paragraph ends with its paragraph mark; Trim drops it and
                     ' surrounding blanks, giving one editor line per paragraph, empty paragraphs as
                     ' empty lines.
-                    q = wDoc.Paragraphs.Cast(Of Word.Paragraph).Select(Function(x) x.Range.Text.Trim()).ToArray()
-                    RichTextBox1.Lines = q 'nur der Text
-                    Dim save As Boolean = False
-                    Dim m = Type.Missing
+                    lines = wDoc.Paragraphs.Cast(Of Word.Paragraph).Select(Function(x) x.Range.Text.Trim()).ToArray()
+                    RichTextBox1.Lines = lines 'nur der Text
                     ' Closes without saving, so the file on disk stays unchanged.
-                    wDoc.Close(save, m, m)
+                    wDoc.Close(SaveChanges:=False)
                 Finally
-                    Dim u = Type.Missing
-                    wApp.Quit(u, u, u)
+                    wApp.Quit()
                 End Try
 
             End If
@@ -88,13 +85,7 @@ Partial Public Class Form1
         With op
             If (.ShowDialog() = DialogResult.OK) Then
 
-                Dim ReadOnly1 As Object = True
-                Dim ReadOnly2 As Object = True
-                Dim Visible_y As Object = True
-                Dim Filepath As Object = op.FileName()
-                Dim missing As Object = Type.Missing
-                Dim Visible_n As Object = False
-                Dim idx As Object = 0
+                Dim Filepath As Object = op.FileName
                 Dim MyWord As New Word.Application()
                 MyWord.Visible = False
 
@@ -102,9 +93,7 @@ Partial Public Class Form1
                 Try
                     Dim MyDocs As Word.Documents = MyWord.Documents
                     Dim oData As IDataObject
-                    ' Positional arguments of Documents.Open are FileName, ConfirmConversions,
-                    ' ReadOnly; both flags are True here.
-                    Dim MyDoc As Word.Document = MyDocs.Open(Filepath, ReadOnly1, ReadOnly2)
+                    Dim MyDoc As Word.Document = MyDocs.Open(Filepath, ConfirmConversions:=True, ReadOnly:=True)
                     MyDoc.ActiveWindow.Selection.WholeStory()
                     ' Replaces whatever the user had on the clipboard.
                     MyDoc.ActiveWindow.Selection.Copy()
@@ -124,7 +113,7 @@ Partial Public Class Form1
                 Finally
                     Dim application As Word._Application = MyWord
 
-                    application.Quit(missing, missing, missing)
+                    application.Quit()
                 End Try
 
             End If

@@ -193,7 +193,7 @@ Partial Public Class Form1
                                 ' Every history line needs at least three "/"-separated fields.
                                 ' The third field is the year and is matched against the current
                                 ' line of annus.txt.
-                                If altetixrecord2(2) = altetixriga_annualita.ToString Then
+                                If altetixrecord2(2) = altetixriga_annualita Then
                                     If altetixrecord2(1) = "Gennaio" Then
                                         ' Only the day is stored. The month is implied by which
                                         ' list box receives the value.

@@ -1,6 +1,3 @@
-Imports System.IO.StringReader
-Imports Microsoft.Web.WebView2.Core
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
