@@ -11,7 +11,7 @@ Partial Class Form1
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         RichTextBox2.Text = ""
         ' Stays empty when the text has no "Fonti:" followed by a URL.
-        Dim fonti2 As String = ""
+        Dim testo_fonti As String = ""
         For a = 0 To RichTextBox1.TextLength - 1
             RichTextBox1.Focus()
             RichTextBox1.Select(a, 6)
@@ -20,7 +20,7 @@ Partial Class Form1
                     RichTextBox1.Select(aa, 8)
                     If RichTextBox1.SelectedText = "https://" Then
                         ' Copies one character at a time until a one-character selection comes
-                        ' back empty, which only happens past the end of the text. fonti2
+                        ' back empty, which only happens past the end of the text. testo_fonti
                         ' therefore holds everything from the first URL to the end, line feeds
                         ' included.
                         For AAA = aa To RichTextBox1.TextLength - 1
@@ -28,7 +28,7 @@ Partial Class Form1
                             If RichTextBox1.SelectedText = Nothing Then
                                 Exit For
                             Else
-                                fonti2 = fonti2 & RichTextBox1.SelectedText
+                                testo_fonti = testo_fonti & RichTextBox1.SelectedText
                             End If
                         Next
                         Exit For
@@ -38,38 +38,39 @@ Partial Class Form1
             End If
         Next
 
-        Dim fonti3 As String()
-        Dim fonti4 As String()
+        Dim parti_intestazione As String()
+        Dim parti_url As String()
         ' Holds 16 entries, indices 0 to 15, and grows for each further non-Facebook URL.
-        Dim fonti5(15) As String
+        Dim link_fonti(15) As String
         ' Stays empty, giving an empty Facebook link, when no Facebook address is found.
-        Dim fonti6 As String = ""
-        Dim provv1 As String
-        Dim c = 0
+        Dim link_facebook As String = ""
+        Dim testo_senza_intestazione As String
+        Dim conta_fonti = 0
         ' Tag state. "chiuso" means no tag open, "aperto" means em is open, "aperto1" means em and
         ' b are open, and "aperto2" means b is open. A change of style closes the open tags that
         ' the new style lacks and opens those it adds.
-        Dim t = "chiuso"
+        Dim stato_tag = "chiuso"
 
         ' Splitting on the heading and joining the pieces again drops the heading text, leaving
         ' only URLs and whitespace.
-        fonti3 = fonti2.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
+        parti_intestazione = testo_fonti.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
 
-        For a = 0 To fonti3.Count - 1
-            provv1 = provv1 & fonti3(a)
+        For a = 0 To parti_intestazione.Count - 1
+            testo_senza_intestazione = testo_senza_intestazione & parti_intestazione(a)
         Next
 
-        fonti4 = provv1.Split({"https://"}, StringSplitOptions.None)
-        For a = 0 To fonti4.Count - 1
+        parti_url = testo_senza_intestazione.Split({"https://"}, StringSplitOptions.None)
+        For a = 0 To parti_url.Count - 1
             If a > 0 Then
-                ' The piece holding the Facebook page address goes to fonti6, and the last such
-                ' piece wins; every other piece goes to fonti5. Both get back the https:// prefix.
-                If fonti4(a).IndexOf("facebook.com/example.page") <> -1 Then
-                    fonti6 = "https://" & fonti4(a)
+                ' The piece holding the Facebook page address goes to link_facebook, and the last
+                ' such piece wins; every other piece goes to link_fonti. Both get back the https://
+                ' prefix.
+                If parti_url(a).IndexOf("facebook.com/example.page") <> -1 Then
+                    link_facebook = "https://" & parti_url(a)
                 Else
-                    If c > UBound(fonti5) Then ReDim Preserve fonti5(c)
-                    fonti5(c) = "https://" & fonti4(a)
-                    c = c + 1
+                    If conta_fonti > UBound(link_fonti) Then ReDim Preserve link_fonti(conta_fonti)
+                    link_fonti(conta_fonti) = "https://" & parti_url(a)
+                    conta_fonti = conta_fonti + 1
                 End If
             End If
         Next
@@ -80,56 +81,56 @@ Partial Class Form1
             ' Style.ToString gives the flag names, so bold plus italic reads "Bold, Italic". A
             ' style with Underline or Strikeout matches no branch, and that character is not
             ' copied.
-            If (t = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
-                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText.ToString
-            ElseIf (t = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "<em>" & RichTextBox1.SelectedText.ToString
-                t = "aperto"
-            ElseIf (t = "aperto") And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText.ToString
-            ElseIf t = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
-            ElseIf t = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto1"
-            ElseIf t = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</em><b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto2"
-            ElseIf (t = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "<em><b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto1"
-            ElseIf (t = "aperto1") And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText.ToString
-            ElseIf t = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b></em>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
-            ElseIf t = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto"
-            ElseIf t = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b></em><b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto2"
-            ElseIf t = "chiuso" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto2"
-            ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
-                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText.ToString
-            ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText.ToString
-                t = "chiuso"
-            ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b><em><b>" & RichTextBox1.SelectedText.ToString
-                t = "aperto1"
-            ElseIf t = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
-                RichTextBox2.Text = RichTextBox2.Text & "</b><em>" & RichTextBox1.SelectedText.ToString
-                t = "aperto"
+            If (stato_tag = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
+                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText
+            ElseIf (stato_tag = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "<em>" & RichTextBox1.SelectedText
+                stato_tag = "aperto"
+            ElseIf (stato_tag = "aperto") And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText
+            ElseIf stato_tag = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</em>" & RichTextBox1.SelectedText
+                stato_tag = "chiuso"
+            ElseIf stato_tag = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto1"
+            ElseIf stato_tag = "aperto" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</em><b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto2"
+            ElseIf (stato_tag = "chiuso") And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "<em><b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto1"
+            ElseIf (stato_tag = "aperto1") And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText
+            ElseIf stato_tag = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b></em>" & RichTextBox1.SelectedText
+                stato_tag = "chiuso"
+            ElseIf stato_tag = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto"
+            ElseIf stato_tag = "aperto1" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b></em><b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto2"
+            ElseIf stato_tag = "chiuso" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
+                RichTextBox2.Text = RichTextBox2.Text & "<b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto2"
+            ElseIf stato_tag = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Bold" Then
+                RichTextBox2.Text = RichTextBox2.Text & RichTextBox1.SelectedText
+            ElseIf stato_tag = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Regular" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b>" & RichTextBox1.SelectedText
+                stato_tag = "chiuso"
+            ElseIf stato_tag = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Bold, Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b><em><b>" & RichTextBox1.SelectedText
+                stato_tag = "aperto1"
+            ElseIf stato_tag = "aperto2" And RichTextBox1.SelectionFont.Style.ToString = "Italic" Then
+                RichTextBox2.Text = RichTextBox2.Text & "</b><em>" & RichTextBox1.SelectedText
+                stato_tag = "aperto"
             End If
         Next a
         ' Closes the tags still open after the last character.
-        If t = "aperto" Then RichTextBox2.Text = RichTextBox2.Text & "</em>"
-        If t = "aperto1" Then RichTextBox2.Text = RichTextBox2.Text & "</b></em>"
-        If t = "aperto2" Then RichTextBox2.Text = RichTextBox2.Text & "</b>"
+        If stato_tag = "aperto" Then RichTextBox2.Text = RichTextBox2.Text & "</em>"
+        If stato_tag = "aperto1" Then RichTextBox2.Text = RichTextBox2.Text & "</b></em>"
+        If stato_tag = "aperto2" Then RichTextBox2.Text = RichTextBox2.Text & "</b>"
 
         ' Must run after the style loop fills RichTextBox2 and before the source list is appended,
         ' so the link markup is not escaped.
@@ -139,21 +140,21 @@ Partial Class Form1
         RichTextBox3.Text = RichTextBox3.Text & vbCr & "<b>Fonti&colon;</b><br />"
 
 
-        For a = 0 To (c - 1)
+        For a = 0 To (conta_fonti - 1)
             ' Each pass drops the last character while any line feed remains, so everything from
             ' the first line feed on is cut. Example: "a.com/x" + LF + LF + "Notes" becomes
             ' "a.com/x".
-            Do While (fonti5(a).IndexOf(Chr(10)) <> -1)
-                fonti5(a) = Mid(fonti5(a), 1, (fonti5(a).Length) - 1)
+            Do While (link_fonti(a).IndexOf(vbLf) <> -1)
+                link_fonti(a) = Mid(link_fonti(a), 1, (link_fonti(a).Length) - 1)
             Loop
             ' Links are numbered from 1 in the order the URLs appear.
-            RichTextBox3.Text = RichTextBox3.Text & vbCr & "<a href=""" & fonti5(a) & """>" & (a + 1).ToString & "</a><br />"
+            RichTextBox3.Text = RichTextBox3.Text & vbCr & "<a href=""" & link_fonti(a) & """>" & (a + 1).ToString & "</a><br />"
         Next a
 
-        Do While (fonti6.IndexOf(Chr(10)) <> -1)
-            fonti6 = Mid(fonti6, 1, (fonti6.Length) - 1)
+        Do While (link_facebook.IndexOf(vbLf) <> -1)
+            link_facebook = Mid(link_facebook, 1, (link_facebook.Length) - 1)
         Loop
-        RichTextBox3.Text = RichTextBox3.Text & vbCr & "<br /><b>Per il post di ICT &dash; Information and Comunications Technology su Facebook&colon;</b><br />" & vbCr & "<a href=""" & fonti6 & """>Facebook</a>"
+        RichTextBox3.Text = RichTextBox3.Text & vbCr & "<br /><b>Per il post di ICT &dash; Information and Comunications Technology su Facebook&colon;</b><br />" & vbCr & "<a href=""" & link_facebook & """>Facebook</a>"
 
 
     End Sub
@@ -163,17 +164,17 @@ Partial Class Form1
     ''' the source heading so the sources are not copied twice, then replaces characters with
     ''' entities.
     ''' </summary>
-    Function modificatesto()
+    Sub modificatesto()
         ' Empties the output first, as the first line may be empty and not overwrite it.
         RichTextBox3.Text = ""
         For n = 0 To RichTextBox2.Lines.Count - 1
-            If RichTextBox2.Lines(n).ToString <> Nothing Then
+            If RichTextBox2.Lines(n) <> Nothing Then
                 If n = 0 Then
-                    RichTextBox3.Text = RichTextBox2.Lines(n).ToString
+                    RichTextBox3.Text = RichTextBox2.Lines(n)
                 ElseIf RichTextBox2.Lines(n).IndexOf("<b>Fonti:") >= 0 Then
                     Exit For
                 Else
-                    RichTextBox3.Text = RichTextBox3.Text & vbCrLf & "<br />" & RichTextBox2.Lines(n).ToString
+                    RichTextBox3.Text = RichTextBox3.Text & vbCrLf & "<br />" & RichTextBox2.Lines(n)
                 End If
             End If
         Next
@@ -248,13 +249,13 @@ Partial Class Form1
         RichTextBox3.Text = Replace(RichTextBox3.Text, "<&sol;b>", "</b>")
         RichTextBox3.Text = Replace(RichTextBox3.Text, "&amp&semi;", "&amp;")
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Runs the same source search as Button4 and shows its progress and the first three URLs in
     ''' TextBox1.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim fonti2 As String = ""
+        Dim testo_fonti As String = ""
         For a = 0 To RichTextBox1.TextLength - 1
             RichTextBox1.Focus()
             RichTextBox1.Select(a, 6)
@@ -267,7 +268,7 @@ Partial Class Form1
                         For AAA = aa To RichTextBox1.TextLength - 1
                             RichTextBox1.Select(AAA, 1)
                             If RichTextBox1.SelectedText <> Nothing Then
-                                fonti2 = fonti2 & RichTextBox1.SelectedText
+                                testo_fonti = testo_fonti & RichTextBox1.SelectedText
                             Else
                                 TextBox1.Text = TextBox1.Text & " "
                                 Exit For
@@ -280,22 +281,23 @@ Partial Class Form1
             End If
         Next
 
-        Dim fonti3 As String()
-        Dim fonti4 As String()
+        Dim parti_intestazione As String()
+        Dim parti_url As String()
 
-        fonti3 = fonti2.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
-        ' Needs the heading to be present, so that fonti3 has two pieces, and at least three URLs,
-        ' so that fonti4 has four pieces. Otherwise there are no three sources to show.
-        If fonti3.Length < 2 Then Exit Sub
-        fonti4 = (fonti3(0) & fonti3(1)).Split({"https://"}, StringSplitOptions.None)
-        If fonti4.Length < 4 Then Exit Sub
+        parti_intestazione = testo_fonti.Split({"Per il post di ICT - Information and Comunications Technology su Facebook:"}, StringSplitOptions.None)
+        ' Needs the heading to be present, so that parti_intestazione has two pieces, and at least
+        ' three URLs, so that parti_url has four pieces. Otherwise there are no three sources to
+        ' show.
+        If parti_intestazione.Length < 2 Then Exit Sub
+        parti_url = (parti_intestazione(0) & parti_intestazione(1)).Split({"https://"}, StringSplitOptions.None)
+        If parti_url.Length < 4 Then Exit Sub
 
         ' Only the third URL is checked for the Facebook address.
-        If fonti4(3).IndexOf("facebook.com/example.page") <> -1 Then
-            fonti4(3) = "facebook"
+        If parti_url(3).IndexOf("facebook.com/example.page") <> -1 Then
+            parti_url(3) = "facebook"
         End If
 
-        TextBox1.Text = " https://" & fonti4(1) & " https://" & fonti4(2) & " https://" & fonti4(3)
+        TextBox1.Text = " https://" & parti_url(1) & " https://" & parti_url(2) & " https://" & parti_url(3)
     End Sub
 
     ''' <summary>
@@ -303,12 +305,12 @@ Partial Class Form1
     ''' Replace table.
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
-        Dim a As Integer
+        Dim codice As Integer
         ' With nothing selected there is no character, and nothing is shown. For a character
         ' stored as a surrogate pair, only the first unit's value is shown.
         If RichTextBox1.SelectionLength = 0 Then Exit Sub
-        a = AscW(RichTextBox1.SelectedText)
-        TextBox1.Text = a.ToString()
+        codice = AscW(RichTextBox1.SelectedText)
+        TextBox1.Text = codice.ToString()
     End Sub
 
     ''' <summary>
